@@ -19,7 +19,6 @@ Public Class PresupuestosDetalleDataSetTests
         Next
     End Sub
 
-    ' J1
     <Fact>
     Public Sub AddsLinesWithValuesAndNewRow()
         Dim ds As New PresupuestosDetalleDataSet()
@@ -85,7 +84,6 @@ Public Class PresupuestosDetalleDataSetTests
         Assert.Throws(Of NoNullAllowedException)(Sub() ds.PresupuestosDetalle.AddPresupuestosDetalleRow(row))
     End Sub
 
-    ' J2
     <Fact>
     Public Sub FindsALineById()
         Dim ds As New PresupuestosDetalleDataSet()
@@ -95,7 +93,6 @@ Public Class PresupuestosDetalleDataSetTests
         Assert.Null(ds.PresupuestosDetalle.FindById(Guid.NewGuid()))
     End Sub
 
-    ' J3
     <Theory>
     <InlineData("Cantidad")>
     <InlineData("Precio")>
@@ -116,7 +113,6 @@ Public Class PresupuestosDetalleDataSetTests
         Assert.Contains("'" & column & "'", e.Message)
     End Sub
 
-    ' J4
     <Fact>
     Public Sub RaisesChangingAndChangedWithTheTypedRow()
         Dim ds As New PresupuestosDetalleDataSet()
@@ -136,7 +132,6 @@ Public Class PresupuestosDetalleDataSetTests
         Assert.All(rows, Sub(r) Assert.Same(line, r))
     End Sub
 
-    ' J5
     <Fact>
     Public Sub RemovesALineAndRaisesDeletingAndDeleted()
         Dim ds As New PresupuestosDetalleDataSet()
@@ -159,7 +154,6 @@ Public Class PresupuestosDetalleDataSetTests
         Assert.Equal(1, ds.PresupuestosDetalle.Count)
     End Sub
 
-    ' J6
     <Fact>
     Public Sub ClonesTheSchema()
         Dim ds As New PresupuestosDetalleDataSet()
@@ -181,7 +175,6 @@ Public Class PresupuestosDetalleDataSetTests
         Assert.Null(ds.PresupuestosDetalle)
     End Sub
 
-    ' J7
     <Fact>
     Public Sub RoundTripsThroughAnXmlFile()
         Dim ds As New PresupuestosDetalleDataSet()
@@ -200,7 +193,6 @@ Public Class PresupuestosDetalleDataSetTests
         End Try
     End Sub
 
-    ' J8
     <Theory>
     <InlineData(SchemaSerializationMode.IncludeSchema)>
     <InlineData(SchemaSerializationMode.ExcludeSchema)>
@@ -231,7 +223,6 @@ Public Class PresupuestosDetalleDataSetTests
         End Using
     End Function
 
-    ' J9
     <Fact>
     Public Sub PublishesTheSchemaOnce()
         Dim xs As New XmlSchemaSet()
@@ -245,7 +236,6 @@ Public Class PresupuestosDetalleDataSetTests
         Assert.Equal("PresupuestosDetalleDataTable", attributes("tableTypeName"))
     End Sub
 
-    ' J10
 #Disable Warning SYSLIB0011
     Private Shared Function BinaryRoundTrip(value As Object) As Object
         Dim formatter As New BinaryFormatter()
