@@ -1,9 +1,3 @@
-Imports System.Data
-Imports System.IO
-Imports System.Xml.Schema
-Imports System.Xml.Serialization
-Imports System.Runtime.Serialization.Formatters.Binary
-
 Public Class PresupuestosDetalleDataSetTests
 
     Private Shared ReadOnly Alta As New Date(2026, 3, 1, 10, 30, 0)
